@@ -1580,5 +1580,241 @@ namespace IxleBex
         [AccessedThroughProperty("BarButtonItem3")]
         [DebuggerBrowsable(DebuggerBrowsableState.Never)]
         private DevExpress.XtraBars.BarButtonItem _BarButtonItem3;
+
+        internal virtual FormAssistant FormAssistant1
+        {
+            get { return _FormAssistant1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _FormAssistant1 = value; }
+        }
+
+        internal virtual DevExpress.XtraBars.Ribbon.RibbonControl RibbonControl1
+        {
+            get { return _RibbonControl1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _RibbonControl1 = value; }
+        }
+
+        internal virtual DevExpress.XtraBars.Ribbon.RibbonStatusBar RibbonStatusBar1
+        {
+            get { return _RibbonStatusBar1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _RibbonStatusBar1 = value; }
+        }
+
+        internal virtual DevExpress.XtraSpreadsheet.SpreadsheetControl SpreadsheetControl1
+        {
+            get { return _SpreadsheetControl1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _SpreadsheetControl1 = value; }
+        }
+
+        internal virtual DevExpress.XtraSpreadsheet.UI.SpreadsheetBarController SpreadsheetBarController1
+        {
+            get { return _SpreadsheetBarController1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _SpreadsheetBarController1 = value; }
+        }
+
+        internal virtual DevExpress.XtraSpreadsheet.SpreadsheetFormulaBarControl SpreadsheetFormulaBarControl1
+        {
+            get { return _SpreadsheetFormulaBarControl1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _SpreadsheetFormulaBarControl1 = value; }
+        }
+
+        internal virtual DevExpress.XtraSpreadsheet.SpreadsheetNameBoxControl SpreadsheetNameBoxControl1
+        {
+            get { return _SpreadsheetNameBoxControl1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _SpreadsheetNameBoxControl1 = value; }
+        }
+
+        internal virtual DevExpress.XtraBars.SkinRibbonGalleryBarItem SkinRibbonGalleryBarItem1
+        {
+            get { return _SkinRibbonGalleryBarItem1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _SkinRibbonGalleryBarItem1 = value; }
+        }
+
+        internal virtual DevExpress.LookAndFeel.DefaultLookAndFeel DefaultLookAndFeel1
+        {
+            get { return _DefaultLookAndFeel1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _DefaultLookAndFeel1 = value; }
+        }
+
+        internal virtual Licenser mstLicenser
+        {
+            get { return _mstLicenser; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _mstLicenser = value; }
+        }
+
+        internal virtual DevExpress.XtraBars.Ribbon.RibbonPageGroup RibbonPageGroup1
+        {
+            get { return _RibbonPageGroup1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _RibbonPageGroup1 = value; }
+        }
+
+        internal virtual DevExpress.XtraBars.Ribbon.ApplicationMenu ApplicationMenu1
+        {
+            get { return _ApplicationMenu1; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set { _ApplicationMenu1 = value; }
+        }
+
+        internal virtual System.Windows.Forms.Timer tmrLock
+        {
+            get { return _tmrLock; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                System.EventHandler handler = tmrLock_Tick;
+                if (_tmrLock != null) _tmrLock.Tick -= handler;
+                _tmrLock = value;
+                if (_tmrLock != null) _tmrLock.Tick += handler;
+            }
+        }
+
+        internal virtual DevExpress.XtraBars.BarButtonItem btnActivate
+        {
+            get { return _btnActivate; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                ItemClickEventHandler handler = btnActivate_ItemClick;
+                if (_btnActivate != null) _btnActivate.ItemClick -= handler;
+                _btnActivate = value;
+                if (_btnActivate != null) _btnActivate.ItemClick += handler;
+            }
+        }
+
+        internal virtual DevExpress.XtraBars.BarButtonItem btnDetails
+        {
+            get { return _btnDetails; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                ItemClickEventHandler handler = btnDetails_ItemClick;
+                if (_btnDetails != null) _btnDetails.ItemClick -= handler;
+                _btnDetails = value;
+                if (_btnDetails != null) _btnDetails.ItemClick += handler;
+            }
+        }
+
+        internal virtual DevExpress.XtraBars.BarButtonItem btnUpdate
+        {
+            get { return _btnUpdate; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                ItemClickEventHandler handler = btnUpdate_ItemClick;
+                if (_btnUpdate != null) _btnUpdate.ItemClick -= handler;
+                _btnUpdate = value;
+                if (_btnUpdate != null) _btnUpdate.ItemClick += handler;
+            }
+        }
+
+        internal virtual DevExpress.XtraBars.BarButtonItem btnAbout
+        {
+            get { return _btnAbout; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                ItemClickEventHandler handler = btnAbout_ItemClick;
+                if (_btnAbout != null) _btnAbout.ItemClick -= handler;
+                _btnAbout = value;
+                if (_btnAbout != null) _btnAbout.ItemClick += handler;
+            }
+        }
+
+        internal virtual DevExpress.XtraBars.BarButtonItem btnClose
+        {
+            get { return _btnClose; }
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                ItemClickEventHandler handler = btnClose_ItemClick;
+                if (_btnClose != null) _btnClose.ItemClick -= handler;
+                _btnClose = value;
+                if (_btnClose != null) _btnClose.ItemClick += handler;
+            }
+        }
+
+        [DebuggerNonUserCode]
+        protected override void Dispose(bool disposing)
+        {
+            try
+            {
+                if (disposing && components != null) components.Dispose();
+            }
+            finally
+            {
+                base.Dispose(disposing);
+            }
+        }
+
+        [DebuggerStepThrough]
+        private void InitializeComponent()
+        {
+            components = new Container();
+            RibbonControl1 = new DevExpress.XtraBars.Ribbon.RibbonControl();
+            ApplicationMenu1 = new DevExpress.XtraBars.Ribbon.ApplicationMenu(components);
+            btnActivate = new DevExpress.XtraBars.BarButtonItem();
+            btnDetails = new DevExpress.XtraBars.BarButtonItem();
+            btnUpdate = new DevExpress.XtraBars.BarButtonItem();
+            btnAbout = new DevExpress.XtraBars.BarButtonItem();
+            btnClose = new DevExpress.XtraBars.BarButtonItem();
+            DevExpress.XtraBars.Ribbon.RibbonPage RibbonPage1 = new DevExpress.XtraBars.Ribbon.RibbonPage();
+            RibbonPageGroup1 = new DevExpress.XtraBars.Ribbon.RibbonPageGroup();
+            SkinRibbonGalleryBarItem1 = new DevExpress.XtraBars.SkinRibbonGalleryBarItem();
+            RibbonStatusBar1 = new DevExpress.XtraBars.Ribbon.RibbonStatusBar();
+            SpreadsheetControl1 = new DevExpress.XtraSpreadsheet.SpreadsheetControl();
+            SpreadsheetFormulaBarControl1 = new DevExpress.XtraSpreadsheet.SpreadsheetFormulaBarControl();
+            SpreadsheetNameBoxControl1 = new DevExpress.XtraSpreadsheet.SpreadsheetNameBoxControl();
+            SpreadsheetBarController1 = new DevExpress.XtraSpreadsheet.UI.SpreadsheetBarController();
+            DefaultLookAndFeel1 = new DevExpress.LookAndFeel.DefaultLookAndFeel(components);
+            FormAssistant1 = new FormAssistant();
+            tmrLock = new System.Windows.Forms.Timer(components);
+            mstLicenser = new Licenser();
+            SuspendLayout();
+            RibbonControl1.ApplicationButtonDropDownControl = ApplicationMenu1;
+            RibbonControl1.Pages.Add(RibbonPage1);
+            ApplicationMenu1.ItemLinks.Add(btnActivate);
+            ApplicationMenu1.ItemLinks.Add(btnDetails);
+            ApplicationMenu1.ItemLinks.Add(btnUpdate);
+            ApplicationMenu1.ItemLinks.Add(btnAbout);
+            ApplicationMenu1.ItemLinks.Add(btnClose);
+            btnActivate.Caption = "Activate";
+            btnDetails.Caption = "Details";
+            btnUpdate.Caption = "Update";
+            btnAbout.Caption = "About";
+            btnClose.Caption = "Close";
+            RibbonPage1.Groups.Add(RibbonPageGroup1);
+            RibbonPage1.Text = "View";
+            RibbonPageGroup1.ItemLinks.Add(SkinRibbonGalleryBarItem1);
+            RibbonPageGroup1.Text = "Skins";
+            SkinRibbonGalleryBarItem1.Caption = "Skin Gallery";
+            SpreadsheetControl1.Dock = System.Windows.Forms.DockStyle.Fill;
+            SpreadsheetFormulaBarControl1.Dock = System.Windows.Forms.DockStyle.Top;
+            SpreadsheetFormulaBarControl1.SpreadsheetControl = SpreadsheetControl1;
+            SpreadsheetNameBoxControl1.Dock = System.Windows.Forms.DockStyle.Top;
+            SpreadsheetNameBoxControl1.SpreadsheetControl = SpreadsheetControl1;
+            SpreadsheetBarController1.Control = SpreadsheetControl1;
+            tmrLock.Enabled = true;
+            tmrLock.Interval = 60000;
+            ClientSize = new System.Drawing.Size(1100, 700);
+            Controls.Add(SpreadsheetControl1);
+            Controls.Add(SpreadsheetFormulaBarControl1);
+            Controls.Add(SpreadsheetNameBoxControl1);
+            Controls.Add(RibbonStatusBar1);
+            Controls.Add(RibbonControl1);
+            Name = "Form1";
+            Text = "IxleBex";
+            ResumeLayout(false);
+            PerformLayout();
+        }
     }
 }
