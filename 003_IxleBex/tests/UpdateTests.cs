@@ -7,7 +7,7 @@ namespace IxleBex.Tests
     {
         private static string Published(string version)
         {
-            string path = Path.GetTempFileName();
+            string path = Path.Combine(Path.GetTempPath(), "IxleBex-version.txt");
             File.WriteAllText(path, version + "\nStand-in for the update server\n");
             return path;
         }
