@@ -18,8 +18,8 @@ namespace IxleBex
 
         public Form1()
         {
-            base.Load += Form1_Load;
-            base.FormClosed += Form1_FormClosed;
+            Load += Form1_Load;
+            FormClosed += Form1_FormClosed;
             InitializeComponent();
         }
 
